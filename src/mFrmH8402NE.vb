@@ -537,8 +537,8 @@ Public Class mFrmH8402NE
             Case 9 ' F9 = フォーマット
                 Dim frm As New mFrmH8402NE_F
 
-                ' The title number comes from the last focused title box. Tags not listed leave
-                ' mTitleNo at the dialog's own default.
+                ' The title number comes from the last focused title box, tags 100 to 110 giving
+                ' titles 1 to 6.
                 Select Case (intI)
 
                     Case 100
@@ -551,6 +551,8 @@ Public Class mFrmH8402NE
                         frm.mTitleNo = 4
                     Case 108
                         frm.mTitleNo = 5
+                    Case 110
+                        frm.mTitleNo = 6
                 End Select
                 frm.mTitle = strTitle
 
