@@ -129,18 +129,15 @@ Namespace Global.clsLBCNT
             Return fncExecute(fncLBCNT_Command("DELETE FROM LBCNT" & mstrLBCNT_KEY))
         End Function
 
-        ' The command with mudtLBCNT(0)'s values as parameters.
+        ' The command with mudtLBCNT(0)'s values as parameters (a String left Nothing goes as "").
         Private Function fncLBCNT_Command(ByVal strSQL As String) As NpgsqlCommand
             Dim cmd As New NpgsqlCommand(strSQL, mcnnMate)
             With mudtLBCNT(0)
                 cmd.Parameters.AddWithValue("KAISYA", .mintKAISYA)
                 cmd.Parameters.AddWithValue("CD", .mintCD)
-                If strSQL.StartsWith("DELETE") OrElse strSQL.StartsWith("SELECT") Then
-                    Return cmd
-                End If
                 For Each objValue As Object In {.mstrTITLE1, .mstrTITLE2, .mstrTITLE3, .mstrTITLE4, .mstrTITLE5, .mstrTITLE6,
                                                 .mintZEIFLG1, .mintZEIFLG2, .mintZEIFLG3, .mintZEIFLG4, .mintZEIFLG5, .mintZEIFLG6, .mintTNMTNO, .mstrPGMID}
-                    cmd.Parameters.AddWithValue(mstrLBCNT_COL(cmd.Parameters.Count - 2), objValue)
+                    cmd.Parameters.AddWithValue(mstrLBCNT_COL(cmd.Parameters.Count - 2), If(objValue, ""))
                 Next
             End With
             Return cmd
@@ -189,20 +186,17 @@ Namespace Global.clsLBCNT
             Return fncExecute(fncLBFMT_Command("DELETE FROM LBFMT" & mstrLBFMT_KEY, 0))
         End Function
 
-        ' The command with mudtLBFMT(intLine)'s values as parameters.
+        ' The command with mudtLBFMT(intLine)'s values as parameters (a String left Nothing goes as "").
         Private Function fncLBFMT_Command(ByVal strSQL As String, ByVal intLine As Integer) As NpgsqlCommand
             Dim cmd As New NpgsqlCommand(strSQL, mcnnMate)
             With mudtLBFMT(intLine)
                 cmd.Parameters.AddWithValue("KAISYA", .mintKAISYA)
                 cmd.Parameters.AddWithValue("TAG", .mintTag)
                 cmd.Parameters.AddWithValue("LINE_NO", intLine)
-                If intLine = 0 Then
-                    Return cmd
-                End If
                 For Each objValue As Object In {.mstrYOUSI_INFO01, .mstrYOUSI_INFO02, .mstrYOUSI_INFO03, .mstrYOUSI_INFO04, .mstrYOUSI_INFO05, .mstrYOUSI_INFO06,
                                                 .mstrFIELD_INFO01, .mstrFIELD_INFO02, .mstrFIELD_INFO03, .mstrFIELD_INFO04, .mstrFIELD_INFO05,
                                                 .mstrFIELD_INFO06, .mstrFIELD_INFO07, .mstrFIELD_INFO08, .mstrFIELD_INFO09, .mstrFIELD_INFO10, .mintTNMTNO, .mstrPGMID}
-                    cmd.Parameters.AddWithValue(mstrLBFMT_COL(cmd.Parameters.Count - 3), objValue)
+                    cmd.Parameters.AddWithValue(mstrLBFMT_COL(cmd.Parameters.Count - 3), If(objValue, ""))
                 Next
             End With
             Return cmd
