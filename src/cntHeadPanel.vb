@@ -14,12 +14,12 @@ Namespace Global.cntHaedPanel
 
         Private mlblName(9) As Label
 
-        ' 表示位置 (mcntHP_NAME と同じ並び)
+        ' 表示位置 (mcntHP_NAME と同じ並び); the forms show their mode at the lower left.
         Private Shared ReadOnly mrecPOS() As Rectangle = {
             New Rectangle(10, 8, 600, 40), New Rectangle(800, 8, 90, 20), New Rectangle(890, 8, 110, 20),
-            New Rectangle(10, 60, 80, 24), New Rectangle(90, 60, 70, 24),
-            New Rectangle(180, 60, 80, 24), New Rectangle(260, 60, 70, 24),
-            New Rectangle(350, 60, 70, 24), New Rectangle(420, 60, 70, 24), New Rectangle(490, 60, 300, 24)}
+            New Rectangle(280, 62, 80, 24), New Rectangle(360, 62, 60, 24),
+            New Rectangle(440, 62, 80, 24), New Rectangle(520, 62, 60, 24),
+            New Rectangle(600, 62, 70, 24), New Rectangle(670, 62, 70, 24), New Rectangle(740, 62, 260, 24)}
 
         Public Sub New()
             BorderStyle = BorderStyle.Fixed3D

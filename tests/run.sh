@@ -22,4 +22,6 @@ for database in h8402ne h8402ne_test; do
 done
 dotnet build tests -nologo -v quiet
 export MONO_IOMAP=all
-xvfb-run -a mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/H8402NE.Tests.dll -parallel none
+log=$(mktemp)
+xvfb-run -a mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/H8402NE.Tests.dll -parallel none | tee "$log"
+awk -F'[:,] *' '/Total:/ { print "tests: " $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed" }' "$log"
