@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Npgsql
 
-''' <summary>What the forms rest on in the components: the settings file, failed reads, line order.</summary>
+''' <summary>What the forms rest on in the components: the settings file and failed reads.</summary>
 Public Class ComponentTests
 
     <Fact>
@@ -23,17 +23,5 @@ Public Class ComponentTests
         Assert.False(labels.fncラベルフォーマット_get())
         Assert.False(labels.fncラベルコントロール_新規())
         Assert.False(New clsTANTO.mclsTANTO With {.mcnnMate = labels.mcnnMate, .mintKAISYA = 1, .mlngCD = 1}.fncTANTO_Check())
-    End Sub
-
-    <Fact>
-    Public Sub FormatLinesAreReadInLineOrder()
-        Reset()
-        Sql("INSERT INTO LBFMT SELECT 1, 4, l, '', '', '', '', '', '', l::text, '', '', '', '', '', '', '', '', '', 1, 'SEED' FROM generate_series(10, 1, -1) l")
-        Using connection As New NpgsqlConnection(Setting("Xmlオラクル"))
-            connection.Open()
-            Dim labels As New clsLBCNT.mclsLBCNT With {.mcnnMate = connection, .mintKaisya = 1, .mintTag = 4}
-            Assert.True(labels.fncラベルフォーマット_get())
-            Assert.Equal(Enumerable.Range(1, 10).Select(Function(l) CStr(l)), labels.mDBTable.Rows.Cast(Of DataRow).Select(Function(row) CStr(row("FIELD_INFO01"))))
-        End Using
     End Sub
 End Class

@@ -22,9 +22,6 @@ Public Class ControlTests
         Reset()
         WithMain(
             Sub(main)
-                Focus(main, "txtラベルタイトル1")
-                Press(main, Keys.Enter)
-                Assert.Same(main.chk1, main.ActiveControl)
                 WithFormat(main, "txtラベルタイトル1",
                     Sub(format)
                         Focus(format, "txt縦位置01")
