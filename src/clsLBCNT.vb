@@ -83,7 +83,7 @@ Namespace Global.clsLBCNT
 
         ''' <summary>Rows for (mintKaisya, mintCd); -1 when the read fails.</summary>
         Public Function fncLbcnt_CheckCnt() As Integer
-            Return fncCount("SELECT COUNT(*) FROM LBCNT WHERE KAISYA = @KAISYA AND CD = @KEY", mintCd)
+            Return fncCount("SELECT COUNT(*) FROM LBCNT" & mstrLBCNT_KEY, "CD", mintCd)
         End Function
 
         ''' <summary>Reads the row keyed by mudtLBCNT(0)'s company and code into it; True when read.</summary>
@@ -152,7 +152,7 @@ Namespace Global.clsLBCNT
 
         ''' <summary>Rows for (mintKaisya, mintTag); -1 when the read fails.</summary>
         Public Function fncLbfmt_CheckCnt() As Integer
-            Return fncCount("SELECT COUNT(*) FROM LBFMT WHERE KAISYA = @KAISYA AND TAG = @KEY", mintTag)
+            Return fncCount("SELECT COUNT(*) FROM LBFMT" & mstrLBFMT_KEY, "TAG", mintTag)
         End Function
 
         ''' <summary>Fills mDBTable with the lines of (mintKaisya, mintTag) in order; False when the read fails.</summary>
@@ -210,12 +210,12 @@ Namespace Global.clsLBCNT
             Return String.Join(", ", Array.ConvertAll(strCOL, Function(strName) strName & " = @" & strName))
         End Function
 
-        ' COUNT(*) of strSQL for company mintKaisya and the second key intKey; -1 when the read fails.
-        Private Function fncCount(ByVal strSQL As String, ByVal intKey As Integer) As Integer
+        ' COUNT(*) of strSQL for company mintKaisya and the second key strKey = intKey; -1 when the read fails.
+        Private Function fncCount(ByVal strSQL As String, ByVal strKey As String, ByVal intKey As Integer) As Integer
             Try
                 Using cmd As New NpgsqlCommand(strSQL, mcnnMate)
                     cmd.Parameters.AddWithValue("KAISYA", mintKaisya)
-                    cmd.Parameters.AddWithValue("KEY", intKey)
+                    cmd.Parameters.AddWithValue(strKey, intKey)
                     Return CInt(cmd.ExecuteScalar())
                 End Using
             Catch ex As Exception
