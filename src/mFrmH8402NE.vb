@@ -82,16 +82,18 @@ Public Class mFrmH8402NE
 
         gobjCommDB.mstrPATH = gstrAPL_PATH
 
-        ' If the common start or the database open fails, the rest of Load is skipped, including
-        ' reading the settings into the globals.
+        ' If the common start or the database open fails, the program ends there, before the
+        ' settings are read into the globals.
         If gobjCommDB.pfc共通開始(Nothing) = False Then
             MsgBox("プログラム開始できませんでした。強制終了いたします。")
 
+            End
             Return
         End If
 
         If gobjCommDB.pfcDBOpen() = False Then
             MsgBox("データベースに接続できませんでした。強制終了いたします。")
+            End
             Return
         End If
 

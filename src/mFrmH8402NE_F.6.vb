@@ -74,6 +74,7 @@ Partial Public Class mFrmH8402NE_F
             Me.Controls("txt縦倍" & i.ToString("00")).Text = ""
             Me.Controls("txt横倍" & i.ToString("00")).Text = ""
             Me.Controls("txtバー高" & i.ToString("00")).Text = ""
+            Me.Controls("txtCD" & i.ToString("00")).Text = ""
             Me.Controls("txt印字データ" & i.ToString("00")).Text = ""
 
         Next

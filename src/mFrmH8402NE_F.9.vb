@@ -174,8 +174,8 @@ Partial Public Class mFrmH8402NE_F
     ''----------------------------------
     Private Function fnc削除処理() As Boolean
 
-        ' コントロール情報初期化
-        gobjLBCNT.subラベルコントロール_Clear_All()
+        ' フォーマット情報初期化
+        gobjLBCNT.subラベルフォーマット_Clear_All()
 
         ' The delete request is given only company and title number, in slot 0. No field rows or
         ' paper settings are filled for it.

@@ -83,7 +83,33 @@ Public Class FormatDialogTests
                         Assert.True(Shows(format.CntFP, "削除しました。"))
                         Assert.Equal("[ 新規処理 ]", format.lbl処理区分.Text)
                         Assert.Equal("", Box(format, "txt文字種01").Text)
+                        Assert.Equal("", Box(format, "txtCD01").Text)
                     End Sub)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AfterAFormatDeleteTheMainScreenStoresItsChangeOnTheFirstF12()
+        Reset()
+        Sql(MainScreenTests.StoredRow)
+        StoreLayout(1)
+        WithMain(
+            Sub(main)
+                WithFormat(main, "txtラベルタイトル1",
+                    Sub(format)
+                        Press(format, Keys.F8)
+                        Press(format, Keys.F12)
+                        Press(format, Keys.F1)
+                    End Sub)
+                Assert.Equal(0L, Sql("SELECT COUNT(*) FROM LBFMT"))
+                ' The record's key is still there, or the F12 below stops on a warning box
+                Assert.Equal(1, gobjLBCNT.mudtLBCNT(0).mintCD)
+                Focus(main, "txtラベルタイトル2")
+                Box(main, "txtラベルタイトル2").SelectAll()
+                Type(main, "表")
+                Press(main, Keys.F12)
+                Assert.Equal("表", Sql("SELECT TITLE2 FROM LBCNT"))
+                Assert.True(Shows(main.CntFP, "変更登録しました。"))
             End Sub)
     End Sub
 

@@ -1,7 +1,7 @@
 ''' <summary>The label control maintenance screen, driven as the program runs it.</summary>
 Public Class MainScreenTests
 
-    Private Const StoredRow As String = "INSERT INTO LBCNT VALUES (1, 1, '前面', '裏面', '', '', '', '特売', 1, 0, 0, 0, 0, 1, 7, 'SEED')"
+    Friend Const StoredRow As String = "INSERT INTO LBCNT VALUES (1, 1, '前面', '裏面', '', '', '', '特売', 1, 0, 0, 0, 0, 1, 7, 'SEED')"
 
     <Fact>
     Public Sub StartReadsTheSettingsAndShowsHeaderKeysAndNewMode()
