@@ -249,11 +249,11 @@ Public Class mFrmH8402NE
 
         CntHP.mcntHP_NAME(8) = Format$(glngIni担当者, "####0")
 
-        ' The loop repeats until the header holds a positive operator code. Only subTANTO_OK
-        ' writes a checked code back into the header.
-        Do While CLng(CntHP.mcntHP_NAME(8)) <= 0
+        ' A code that is not positive is checked once more. Nothing here asks for another code,
+        ' so a code still not positive stays in the header and the screen opens with it.
+        If CLng(CntHP.mcntHP_NAME(8)) <= 0 Then
             Call subTANTO_Get(False)
-        Loop
+        End If
 
 
         Dim intSu As Integer
@@ -325,7 +325,8 @@ Public Class mFrmH8402NE
     Private Sub subTextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ' The tag identifies which title box has focus. intI and strTitle keep the last focused
-        ' title box and its text for the F9 dialog. Focusing a check box does not change them.
+        ' title box and its text for the F9 dialog; leaving the box or pressing F9 in it takes the
+        ' text again, edits included. Focusing a check box does not change them.
         intI = CInt(CType(sender, TextBox).Tag)
 
         strTitle = (CType(sender, TextBox).Text)
@@ -370,6 +371,7 @@ Public Class mFrmH8402NE
         ' Leaving a box puts the caret at the end of its text and removes any selection, so the
         ' next entry does not start with the text selected.
         CType(sender, NnsTextBox.NnsTextBox).Select(CType(sender, NnsTextBox.NnsTextBox).Text.Length, 0)
+        strTitle = CType(sender, NnsTextBox.NnsTextBox).Text
 
     End Sub
     Private Sub sub画面初期化()
@@ -556,6 +558,7 @@ Public Class mFrmH8402NE
                     Case 110
                         frm.mTitleNo = 6
                 End Select
+                If TypeOf ActiveControl Is NnsTextBox.NnsTextBox Then strTitle = ActiveControl.Text
                 frm.mTitle = strTitle
 
 

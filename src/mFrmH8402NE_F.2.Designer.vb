@@ -302,7 +302,7 @@ Partial Class mFrmH8402NE_F
         Me.txtバー高01.NnsExitCheck = False
         Me.txtバー高01.NnsFormat = "0000"
         Me.txtバー高01.NnsMaxByte = 4
-        Me.txtバー高01.NnsMaxValue = New Decimal(New Integer() {9990, 0, 0, 0})
+        Me.txtバー高01.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txtバー高01.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtバー高01.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.IS_HANKANA
         Me.txtバー高01.NnsMsg = ""

@@ -36,8 +36,8 @@ Partial Public Class mFrmH8402NE_F
     End Sub
 
     ''' <summary>
-    ''' Every step below depends on the one before it. An early Exit Sub leaves the shared
-    ''' connection and all later globals unset.
+    ''' Every step below depends on the one before it, so a failed start or database open ends
+    ''' the program before the shared connection and the later globals are set.
     ''' </summary>
     Private Sub mFrmH1205MT_Load(ByVal sender As System.Object, _
                                  ByVal e As System.EventArgs) _
@@ -57,6 +57,7 @@ Partial Public Class mFrmH8402NE_F
 
         If Not ModH1205MT_Main.gobjCommDB.pfc共通開始(Nothing) Then
             MsgBox("プログラム開始できませんでした。強制終了いたします。", MsgBoxStyle.OkOnly)
+            End
             Exit Sub
         End If
 
@@ -64,6 +65,7 @@ Partial Public Class mFrmH8402NE_F
         ' already open is reused rather than reopened.
         If ModH1205MT_Main.gobjCommDB.CommConnection.State = ConnectionState.Closed AndAlso Not ModH1205MT_Main.gobjCommDB.pfcDBOpen() Then
             MsgBox("データベースに接続できませんでした。強制終了いたします。", MsgBoxStyle.OkOnly)
+            End
             Exit Sub
         End If
 

@@ -542,12 +542,13 @@ Partial Public Class mFrmH8402NE_F
         'キャンセルされるまで担当者コード入力
         Call subTANTO_Get(False)
         ' The header copy of the staff code is refreshed from glngIni担当者, which the prompt sets.
-        ' CLng in the next check needs this slot to hold a number.
+        ' CLng in the next check needs this slot to hold a number. A code that is not positive is
+        ' checked once more and, as nothing asks for another, stays in the header.
         CntHP.mcntHP_NAME(8) = Format(glngIni担当者, "####0")
 
-        While CLng(CntHP.mcntHP_NAME(8)) <= 0
+        If CLng(CntHP.mcntHP_NAME(8)) <= 0 Then
             Call subTANTO_Get(False)
-        End While
+        End If
 
         'キー情報クリア
         gobjLBCNT.mintKaisya = gintIni会社 '会社情報

@@ -122,16 +122,22 @@ Public Class MainScreenTests
 
     <Fact>
     Public Sub AnUnknownOperatorIsShownUnregisteredAndTheScreenStillWorks()
-        Reset("Xml担当者", "42")
-        WithMain(
-            Sub(main)
-                Assert.Equal("42", main.CntHP.mcntHP_NAME(8))
-                Assert.Equal("担当者未登録", main.CntHP.mcntHP_NAME(9))
-                Focus(main, "txtラベルタイトル1")
-                Type(main, "前面")
-                Press(main, Keys.F12)
-                Assert.Equal("前面", Sql("SELECT TITLE1 FROM LBCNT"))
-            End Sub)
+        For Each code In {"42", "0"}
+            Reset("Xml担当者", code)
+            ' Code 0 once kept both screens checking it for ever: the run ends rather than hang.
+            Using watchdog As New Threading.Timer(Sub(state) Environment.FailFast("the operator check hangs"), Nothing, 60000, Threading.Timeout.Infinite)
+                WithMain(
+                    Sub(main)
+                        Assert.Equal(code, main.CntHP.mcntHP_NAME(8))
+                        Assert.Equal("担当者未登録", main.CntHP.mcntHP_NAME(9))
+                        Focus(main, "txtラベルタイトル1")
+                        Type(main, "前面")
+                        Press(main, Keys.F12)
+                        Assert.Equal("前面", Sql("SELECT TITLE1 FROM LBCNT"))
+                        WithFormat(main, "txtラベルタイトル1", Sub(format) Assert.Equal("担当者未登録", format.CntHP.mcntHP_NAME(9)))
+                    End Sub)
+            End Using
+        Next
     End Sub
 
     <Fact>
