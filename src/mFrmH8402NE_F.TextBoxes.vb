@@ -100,5 +100,29 @@ Partial Class mFrmH8402NE_F
     Private WithEvents txt文字間07 As NnsTextBox.NnsTextBox
     Private WithEvents txt回転10 As NnsTextBox.NnsTextBox
     Private WithEvents txt回転09 As NnsTextBox.NnsTextBox
+    Private WithEvents txt回転08 As NnsTextBox.NnsTextBox
+    Private WithEvents txt回転07 As NnsTextBox.NnsTextBox
+    Private WithEvents txt横位置10 As NnsTextBox.NnsTextBox
+    Private WithEvents txt横位置09 As NnsTextBox.NnsTextBox
+    Private WithEvents txt横位置08 As NnsTextBox.NnsTextBox
+    Private WithEvents txt横位置07 As NnsTextBox.NnsTextBox
+    Private WithEvents txt縦位置10 As NnsTextBox.NnsTextBox
+    Private WithEvents txt縦位置09 As NnsTextBox.NnsTextBox
+    Private WithEvents txt縦位置07 As NnsTextBox.NnsTextBox
+    Private WithEvents txt縦位置08 As NnsTextBox.NnsTextBox
+    Private WithEvents txt文字種10 As NnsTextBox.NnsTextBox
+    Private WithEvents txt文字種09 As NnsTextBox.NnsTextBox
+    Private WithEvents txt文字種08 As NnsTextBox.NnsTextBox
+    Private WithEvents txt文字種07 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD07 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD08 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD09 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD10 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD06 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD05 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD04 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD03 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD02 As NnsTextBox.NnsTextBox
+    Private WithEvents txtCD01 As NnsTextBox.NnsTextBox
 
 End Class
