@@ -191,27 +191,27 @@ Public Class mFrmH8402NE
 
         With CntFP
             .mcntFPintF_FUNC(0) = True
-            .mcntFPintF_FUNC(1) = True
-            .mcntFPstrL_NAME(1) = "F1"
-            .mcntFPstrB_NAME(1) = "終了"
-            .mcntFPcolBColor(1) = Color.LightCoral
-            .mcntFPcolFColor(1) = Color.Black
+            .mcntFPintF_FUNC(F終了) = True
+            .mcntFPstrL_NAME(F終了) = "F1"
+            .mcntFPstrB_NAME(F終了) = "終了"
+            .mcntFPcolBColor(F終了) = Color.LightCoral
+            .mcntFPcolFColor(F終了) = Color.Black
 
-            .mcntFPintF_FUNC(3) = True
-            .mcntFPstrL_NAME(3) = "F3"
-            .mcntFPstrB_NAME(3) = "中止"
-            .mcntFPcolBColor(3) = Color.LightPink
-            .mcntFPcolFColor(3) = Color.Red
+            .mcntFPintF_FUNC(F中止) = True
+            .mcntFPstrL_NAME(F中止) = "F3"
+            .mcntFPstrB_NAME(F中止) = "中止"
+            .mcntFPcolBColor(F中止) = Color.LightPink
+            .mcntFPcolFColor(F中止) = Color.Red
 
-            .mcntFPintF_FUNC(5) = False
-            .mcntFPintF_FUNC(6) = False
-            .mcntFPintF_FUNC(7) = False
+            .mcntFPintF_FUNC(Fフリー) = False
+            .mcntFPintF_FUNC(F新規) = False
+            .mcntFPintF_FUNC(F変更) = False
 
-            .mcntFPintF_FUNC(8) = True
-            .mcntFPstrL_NAME(8) = "F8"
-            .mcntFPstrB_NAME(8) = "削除"
-            .mcntFPcolBColor(8) = gcolB削除
-            .mcntFPcolFColor(8) = gcolF削除
+            .mcntFPintF_FUNC(F削除) = True
+            .mcntFPstrL_NAME(F削除) = "F8"
+            .mcntFPstrB_NAME(F削除) = "削除"
+            .mcntFPcolBColor(F削除) = gcolB削除
+            .mcntFPcolFColor(F削除) = gcolF削除
 
             .mcntFPintF_FUNC(9) = True
             .mcntFPstrL_NAME(9) = "F9"
@@ -236,7 +236,7 @@ Public Class mFrmH8402NE
         End With
 
 
-        mint処理区分 = 0
+        mint処理区分 = フリー
 
         sub処理区分画面設定()
 
@@ -392,9 +392,9 @@ Public Class mFrmH8402NE
 
         ' F12 starts disabled when the screen is shown and is enabled from here on. F5 to F7 stay
         ' disabled.
-        Me.Fkey(1) = True
-        Me.Fkey(3) = True
-        Me.Fkey(8) = True
+        Me.Fkey(F終了) = True
+        Me.Fkey(F中止) = True
+        Me.Fkey(F削除) = True
         Me.Fkey(9) = True
         Me.Fkey(F実行) = True
 
@@ -459,7 +459,7 @@ Public Class mFrmH8402NE
 
         Else
 
-            If (1 = intI Or 3 = intI) Then
+            If (F終了 = intI Or F中止 = intI) Then
 
                 Dim intTag As Integer = CInt(ActiveControl.Tag)
 
@@ -478,11 +478,11 @@ Public Class mFrmH8402NE
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
 
         Select Case e
-            Case 1 ' F1 = 終了
+            Case F終了 ' F1 = 終了
 
                 Me.Close()
 
-            Case 3 ' F3 =中止 
+            Case F中止 ' F3 =中止 
 
                 sub画面初期化()
 
@@ -532,7 +532,7 @@ Public Class mFrmH8402NE
                 Me.txtラベルタイトル1.Focus()
 
 
-            Case 8 ' F8 = 削除
+            Case F削除 ' F8 = 削除
 
                 mint処理区分 = 削除
 
@@ -963,7 +963,7 @@ sub終了:
             .mintZEIFLG6 = (chk6.Checked * -1)
 
 
-            .mstrPGMID = "H8402NE"
+            .mstrPGMID = gstrPGMID
         End With
 
 

@@ -278,12 +278,12 @@ Partial Public Class mFrmH8402NE_F
         If gblnIni実行chk = True Then
             '確認メッセージ
             Dim strMSG As String = ""
-            ' For any mode other than 1 to 3, the message stays empty.
-            If mint処理区分 = 1 Then
+            ' For any mode other than 新規, 変更 and 削除, the message stays empty.
+            If mint処理区分 = 新規 Then
                 strMSG = "　新規登録処理　を実行してもいいですか？　"
-            ElseIf mint処理区分 = 2 Then
+            ElseIf mint処理区分 = 変更 Then
                 strMSG = "　変更登録処理　を実行してもいいですか？　"
-            ElseIf mint処理区分 = 3 Then
+            ElseIf mint処理区分 = 削除 Then
                 strMSG = "　削除処理　を実行してもいいですか？　"
             End If
 
@@ -299,7 +299,7 @@ Partial Public Class mFrmH8402NE_F
 
         Dim blnRtn As Boolean
 
-        If mint処理区分 = 1 Then
+        If mint処理区分 = 新規 Then
 
             ' A failed read is treated as an error, not as "no record", so a failed lookup cannot
             ' lead to a duplicate add.
@@ -319,7 +319,7 @@ Partial Public Class mFrmH8402NE_F
                 blnRtn = False
             End If
 
-        ElseIf mint処理区分 = 2 Then
+        ElseIf mint処理区分 = 変更 Then
             blnRtn = fnc変更処理()
 
         Else
@@ -328,11 +328,11 @@ Partial Public Class mFrmH8402NE_F
 
         ' Only the mode that just ran decides the success message. The mode is reset further down.
         If blnRtn = True Then
-            If mint処理区分 = 1 Then
+            If mint処理区分 = 新規 Then
                 CntFP.mcntFPstrMsg = "新規登録しました。"
-            ElseIf mint処理区分 = 2 Then
+            ElseIf mint処理区分 = 変更 Then
                 CntFP.mcntFPstrMsg = "変更登録しました。"
-            ElseIf mint処理区分 = 3 Then
+            ElseIf mint処理区分 = 削除 Then
                 CntFP.mcntFPstrMsg = "削除しました。"
 
             End If
@@ -374,14 +374,14 @@ Partial Public Class mFrmH8402NE_F
             End If
 
             ' An existing record always reopens in change mode, including right after an add.
-            mint処理区分 = 2
+            mint処理区分 = 変更
             Call sub処理区分画面設定()
             Call subラベル内容表示()
 
         Else
             ' With no record left, for example after a delete, the screen goes back to add mode.
             ' The boxes stay empty and only the tag and title are shown.
-            mint処理区分 = 1
+            mint処理区分 = 新規
             Call sub処理区分画面設定()
             lblTagNo.Text = "タグ番号:" + mTitleNo.ToString("00")
             lblTitle.Text = mTitle

@@ -80,9 +80,9 @@ Partial Public Class mFrmH8402NE_F
         Next
         ' These are the keys CntFP_cntFkey_Down acts on: 1 ends, 3 clears, 8 deletes, 9 shows
         ' help, and F実行 runs the update.
-        Fkey(1) = True
-        Fkey(3) = True
-        Fkey(8) = True
+        Fkey(F終了) = True
+        Fkey(F中止) = True
+        Fkey(F削除) = True
         Fkey(9) = True
         Fkey(F実行) = True
 
@@ -132,7 +132,7 @@ Partial Public Class mFrmH8402NE_F
             mblnChk_Cancel = False
             mblnFButton_On = False
         Else
-            If intI = 1 Or intI = 3 Then
+            If intI = F終了 Or intI = F中止 Then
                 Dim intTag As Integer
                 intTag = Me.ActiveControl.Tag
                 Select Case intTag
@@ -149,10 +149,10 @@ Partial Public Class mFrmH8402NE_F
 
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Dim intRet As Integer
-        If e = 1 Then
+        If e = F終了 Then
             '終了
             Close()
-        ElseIf e = 3 Then
+        ElseIf e = F中止 Then
             ' The screen is cleared first, so no fields from the previous tag remain when the new
             ' one is shown.
             sub画面初期化()
@@ -176,11 +176,11 @@ Partial Public Class mFrmH8402NE_F
                     Exit Sub
                 End If
 
-                mint処理区分 = 2
+                mint処理区分 = 変更
                 sub処理区分画面設定()
                 subラベル内容表示()
             Else
-                mint処理区分 = 1
+                mint処理区分 = 新規
                 sub処理区分画面設定()
                 ' Format "00" pads the tag number, so tag 5 shows as "05".
                 lblTagNo.Text = "タグ番号:" & mTitleNo.ToString("00")
@@ -190,10 +190,10 @@ Partial Public Class mFrmH8402NE_F
 
             txt縦サイズ.Focus()
 
-        ElseIf e = 8 Then
+        ElseIf e = F削除 Then
 
             '削除
-            mint処理区分 = 3
+            mint処理区分 = 削除
             sub処理区分画面設定()
 
         ElseIf e = 9 Then
@@ -224,32 +224,32 @@ Partial Public Class mFrmH8402NE_F
     Private Sub sub処理区分画面設定()
 
         Select Case mint処理区分
-            Case 0
+            Case フリー
                 'フリー処理
                 Me.BackColor = gcolBフリー
                 Me.lbl処理区分.ForeColor = gcolFフリー
                 Me.lbl処理区分.Text = gstrフリー処理
-            Case 1
+            Case 新規
                 '新規
                 Me.BackColor = gcolB新規
                 Me.lbl処理区分.Text = gstr新規処理
                 Me.lbl処理区分.ForeColor = gcolF新規
                 Me.lbl処理区分.Text = gstr新規処理
 
-            Case 2
+            Case 変更
                 '変更
                 Me.BackColor = gcolB変更
                 Me.lbl処理区分.Text = gstr新規処理
                 Me.lbl処理区分.ForeColor = gcolF変更
                 Me.lbl処理区分.Text = gstr変更処理
 
-            Case 3
+            Case 削除
                 Me.BackColor = gcolB削除
                 Me.lbl処理区分.Text = gstr新規処理
                 Me.lbl処理区分.ForeColor = gcolF削除
                 Me.lbl処理区分.Text = gstr削除処理
 
-            Case 4
+            Case 出力
                 Me.BackColor = gcolB印字
                 Me.lbl処理区分.Text = gstr印字処理
                 Me.lbl処理区分.ForeColor = gcolF印字

@@ -486,25 +486,25 @@ Partial Public Class mFrmH8402NE_F
         CntFP.mcntFPintF_FUNC(0) = True
         ' Each key uses the same index across the flag, label, caption and colour arrays. F1 is
         ' index 1, F3 is index 3, and so on.
-        CntFP.mcntFPintF_FUNC(1) = True  'F1
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "終了"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
-        CntFP.mcntFPintF_FUNC(3) = True                 'F3
-        CntFP.mcntFPstrL_NAME(3) = "F3"
-        CntFP.mcntFPstrB_NAME(3) = "中止"
-        CntFP.mcntFPcolBColor(3) = Color.LightPink
-        CntFP.mcntFPcolFColor(3) = Color.Red
+        CntFP.mcntFPintF_FUNC(F終了) = True  'F1
+        CntFP.mcntFPstrL_NAME(F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(F終了) = "終了"
+        CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(F終了) = Color.Black
+        CntFP.mcntFPintF_FUNC(F中止) = True                 'F3
+        CntFP.mcntFPstrL_NAME(F中止) = "F3"
+        CntFP.mcntFPstrB_NAME(F中止) = "中止"
+        CntFP.mcntFPcolBColor(F中止) = Color.LightPink
+        CntFP.mcntFPcolFColor(F中止) = Color.Red
         ' F5 to F7 are switched off here and get no caption or colours.
         CntFP.mcntFPintF_FUNC(5) = False                'F5
-        CntFP.mcntFPintF_FUNC(6) = False               'F6
-        CntFP.mcntFPintF_FUNC(7) = False               'F7
-        CntFP.mcntFPintF_FUNC(8) = True               'F8
-        CntFP.mcntFPstrL_NAME(8) = "F8"
-        CntFP.mcntFPstrB_NAME(8) = "削除"
-        CntFP.mcntFPcolBColor(8) = gcolB削除
-        CntFP.mcntFPcolFColor(8) = gcolF削除
+        CntFP.mcntFPintF_FUNC(F新規) = False               'F6
+        CntFP.mcntFPintF_FUNC(F変更) = False               'F7
+        CntFP.mcntFPintF_FUNC(F削除) = True               'F8
+        CntFP.mcntFPstrL_NAME(F削除) = "F8"
+        CntFP.mcntFPstrB_NAME(F削除) = "削除"
+        CntFP.mcntFPcolBColor(F削除) = gcolB削除
+        CntFP.mcntFPcolFColor(F削除) = gcolF削除
         CntFP.mcntFPintF_FUNC(9) = True                 'F9
         CntFP.mcntFPstrL_NAME(9) = "F9"
         CntFP.mcntFPstrB_NAME(9) = "ヘルプ"
@@ -528,9 +528,9 @@ Partial Public Class mFrmH8402NE_F
         ' The footer is drawn only after all key slots and Fkey are set.
         Call CntFP.cntsubFP_Disp(1)
 
-        ' Mode 0 is the state used while the staff code is asked for. Later it becomes 1 for a new
-        ' layout or 2 for an existing one, and sub処理区分画面設定 is called after each change.
-        Me.mint処理区分 = 0
+        ' Mode フリー is the state used while the staff code is asked for. Later it becomes 新規 for a new
+        ' layout or 変更 for an existing one, and sub処理区分画面設定 is called after each change.
+        Me.mint処理区分 = フリー
         Call sub処理区分画面設定()
 
 
@@ -565,7 +565,7 @@ Partial Public Class mFrmH8402NE_F
             Exit Sub
         End If
 
-        ' The existing layout is loaded and shown in mode 2.
+        ' The existing layout is loaded and shown in mode 変更.
         If intCnt > 0 Then
             'データ存在する場合
             Call gobjLBCNT.subラベルフォーマット_Clear_All()
@@ -587,13 +587,13 @@ Partial Public Class mFrmH8402NE_F
             End If
             ' The mode is switched before subラベル内容表示, so the screen is set for editing before the
             ' loaded values are filled in.
-            Me.mint処理区分 = 2
+            Me.mint処理区分 = 変更
             Call sub処理区分画面設定()
             Call subラベル内容表示()
         Else
-            ' No layout exists for this tag, so a new one is started in mode 1, with only the tag
+            ' No layout exists for this tag, so a new one is started in mode 新規, with only the tag
             ' number and title filled in.
-            Me.mint処理区分 = 1
+            Me.mint処理区分 = 新規
             Call sub処理区分画面設定()
 
             'データがない場合初期値設定
