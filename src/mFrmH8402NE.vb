@@ -461,8 +461,6 @@ Public Class mFrmH8402NE
 
             If (F終了 = intI Or F中止 = intI) Then
 
-                Dim intTag As Integer = CInt(ActiveControl.Tag)
-
                 ' Pressing F1 or F3 with the mouse while the operator check is in error sets the
                 ' cancel flag. Releasing the key (e False) clears it again.
                 If mblnERR_On = True And mblnFButton_On = False Then

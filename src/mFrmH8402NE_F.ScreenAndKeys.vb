@@ -26,9 +26,6 @@ Partial Public Class mFrmH8402NE_F
     End Sub
 
     Private Sub subTextBox_GotFocus(sender As Object, e As System.EventArgs)
-        Dim TextTag As Integer
-
-        TextTag = DirectCast(sender, TextBox).Tag
         lblMemo1.Text = ""
     End Sub
 
@@ -133,11 +130,6 @@ Partial Public Class mFrmH8402NE_F
             mblnFButton_On = False
         Else
             If intI = F終了 Or intI = F中止 Then
-                Dim intTag As Integer
-                intTag = Me.ActiveControl.Tag
-                Select Case intTag
-                    Case Else
-                End Select
                 ' The cancel flag is set only while an error is showing and no function button
                 ' press is in progress.
                 If mblnERR_On And Not mblnFButton_On Then

@@ -13,7 +13,6 @@ Partial Public Class mFrmH8402NE_F
         ' the lookup failed, 0 means none, and anything above 0 means one exists.
         Dim intCnt As Integer
         Dim intRec As Integer
-        Dim strMsg As String = ""
 
         ' Every input box shares the same Leave, GotFocus and MouseClick handlers. Shown is raised
         ' only on the first display, so each handler is attached once per form instance. A new
