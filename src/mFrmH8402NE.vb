@@ -35,7 +35,7 @@ Public Class mFrmH8402NE
 
     Private mintBumon As Integer
 
-    Private intI As Integer
+    Private mintTitleTag As Integer
     Private strTitle As String
 
     ''' <summary>
@@ -324,14 +324,14 @@ Public Class mFrmH8402NE
     End Sub
     Private Sub subTextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        ' The tag identifies which title box has focus. intI and strTitle keep the last focused
-        ' title box and its text for the F9 dialog; leaving the box or pressing F9 in it takes the
-        ' text again, edits included. Focusing a check box does not change them.
-        intI = CInt(CType(sender, TextBox).Tag)
+        ' The tag identifies which title box has focus. mintTitleTag and strTitle keep the last
+        ' focused title box and its text for the F9 dialog; leaving the box or pressing F9 in it
+        ' takes the text again, edits included. Focusing a check box does not change them.
+        mintTitleTag = CInt(CType(sender, TextBox).Tag)
 
         strTitle = (CType(sender, TextBox).Text)
 
-        Select Case intI
+        Select Case mintTitleTag
             Case 100
                 lblMemo1.Text = "ラベルタイトル（１）を入力してください。"
             Case 102
@@ -541,7 +541,7 @@ Public Class mFrmH8402NE
 
                 ' The title number comes from the last focused title box, tags 100 to 110 giving
                 ' titles 1 to 6.
-                Select Case (intI)
+                Select Case (mintTitleTag)
 
                     Case 100
                         frm.mTitleNo = 1
