@@ -12,6 +12,8 @@ if [ -n "$missing" ]; then
     $sudo apt-get update
     DEBIAN_FRONTEND=noninteractive $sudo apt-get install -y $missing
 fi
+# A server killed with its session leaves its socket lock; with no server answering, that lock is stale.
+$as_postgres pg_isready -q || $sudo rm -f /var/run/postgresql/.s.PGSQL.*.lock
 $sudo service postgresql start
 until $as_postgres pg_isready -q; do sleep 1; done
 export PGOPTIONS=--client-min-messages=warning PGPASSWORD=h8402ne
